@@ -9,4 +9,26 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExportWritesThePricesInTheFormatOfForm1OverAnExistingFile()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".xlsx")
+        IO.File.WriteAllText(path, "not a workbook")
+        Try
+            Using form As New WinGridExportTest.Form1
+                form.Show()
+                form.UltraGridExcelExporter1.Export(form.UltraGrid1, path)
+            End Using
+            Using package As New OfficeOpenXml.ExcelPackage(New IO.FileInfo(path))
+                Dim sheet = package.Workbook.Worksheets(1)
+                Assert.Equal("Price", sheet.Cells("A1").Value)
+                For i = 1 To 10
+                    Assert.Equal(i * 57.0, sheet.Cells(i + 1, 1).Value)
+                    Assert.Equal("£#,##0.00", sheet.Cells(i + 1, 1).Style.Numberformat.Format)
+                Next
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
 End Class
