@@ -31,4 +31,17 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RightTabOpensAndClosesTheExplorerBarPane()
+        Using form As New WinGridExportTest.Form1
+            form.Show()
+            Dim tab = CType(form._Form1UnpinnedTabAreaRight.Controls(0), Button)
+            Assert.False(form.UltraExplorerBar1.Visible)
+            tab.PerformClick()
+            Assert.True(form.UltraExplorerBar1.Visible)
+            tab.PerformClick()
+            Assert.False(form.UltraExplorerBar1.Visible)
+        End Using
+    End Sub
+
 End Class
