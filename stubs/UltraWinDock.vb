@@ -25,7 +25,7 @@ Namespace Infragistics.Win.UltraWinDock
         ' while a pinned pane is on its side.
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             For Each c As Control In HostControl.Controls
-                Dim panes = DockAreas.Where(Function(a) CInt(a.DockedLocation) = CInt(c.Dock)).SelectMany(Function(a) a.Panes).Cast(Of DockableControlPane)()
+                Dim panes = DockAreas.Where(Function(a) a.DockedLocation = c.Dock).SelectMany(Function(a) a.Panes).Cast(Of DockableControlPane)()
                 If TypeOf c Is UnpinnedTabArea Then
                     For Each pane In panes.Where(Function(p) Not p.Pinned)
                         c.Controls.Add(New UnpinnedTab(pane))
